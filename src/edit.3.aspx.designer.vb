@@ -1,0 +1,4 @@
+Partial Public Class passwords_templates_edit
+    Inherits System.Web.UI.Page
+
+End Class
