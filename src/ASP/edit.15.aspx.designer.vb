@@ -2,61 +2,6 @@ Namespace ASP
 Partial Public Class passwords_templates_edit_aspx
     Inherits Global.passwords_templates_edit
 
-    '''<summary>
-    '''ExpiryDateHideColumnCheckBox control.
-    '''</summary>
-    Protected WithEvents ExpiryDateHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''NotesCheckBox control.
-    '''</summary>
-    Protected WithEvents NotesCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''NotesRequiredCheckBox control.
-    '''</summary>
-    Protected WithEvents NotesRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''NotesHideColumnCheckBox control.
-    '''</summary>
-    Protected WithEvents NotesHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''Image18 control.
-    '''</summary>
-    Protected WithEvents Image18 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''GenericField1CheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField1CheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''GenericField1Label control.
-    '''</summary>
-    Protected WithEvents GenericField1Label As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''GenericField1Textbox control.
-    '''</summary>
-    Protected WithEvents GenericField1Textbox As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''GenericField1RequiredCheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField1RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''GenericField1EncryptCheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField1EncryptCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''GenericField1HideColumnCheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField1HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control391() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl

@@ -10,46 +10,6 @@ Namespace ASP
 Partial Public Class passwords_templates_edit_aspx
     Inherits Global.passwords_templates_edit
 
-    '''<summary>
-    '''GenericField4HideColumnCheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField4HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''PasswordField4Settings control.
-    '''</summary>
-    Protected WithEvents PasswordField4Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''SelectField4Values control.
-    '''</summary>
-    Protected WithEvents SelectField4Values As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''SelectField4Settings control.
-    '''</summary>
-    Protected WithEvents SelectField4Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''RadioField4Values control.
-    '''</summary>
-    Protected WithEvents RadioField4Values As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''RadioField4Settings control.
-    '''</summary>
-    Protected WithEvents RadioField4Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''GenericField5CheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField5CheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''GenericField5Label control.
-    '''</summary>
-    Protected WithEvents GenericField5Label As Global.System.Web.UI.WebControls.Label
-
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlGenericField4HideColumnCheckBox() As CheckBox
         Dim ctrl As New CheckBox()

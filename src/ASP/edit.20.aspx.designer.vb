@@ -5,22 +5,6 @@ Namespace ASP
 Partial Public Class passwords_templates_edit_aspx
     Inherits Global.passwords_templates_edit
 
-    Protected WithEvents GenericField5Textbox As WebControls.TextBox
-
-    Protected WithEvents GenericField5RequiredCheckBox As WebControls.CheckBox
-
-    Protected WithEvents GenericField5EncryptCheckBox As WebControls.CheckBox
-
-    Protected WithEvents GenericField5HideColumnCheckBox As WebControls.CheckBox
-
-    Protected WithEvents PasswordField5Settings As HtmlControls.HtmlGenericControl
-
-    Protected WithEvents SelectField5Values As WebControls.TextBox
-
-    Protected WithEvents SelectField5Settings As HtmlControls.HtmlGenericControl
-
-    Protected WithEvents RadioField5Values As WebControls.TextBox
-
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control522() As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                                                        ")

@@ -2,56 +2,6 @@ Namespace ASP
     Partial Public Class passwords_templates_edit_aspx
         Inherits Global.passwords_templates_edit
 
-        '''<summary>
-        '''SelectField6Values control.
-        '''</summary>
-        Protected WithEvents SelectField6Values As Global.System.Web.UI.WebControls.TextBox
-
-        '''<summary>
-        '''SelectField6Settings control.
-        '''</summary>
-        Protected WithEvents SelectField6Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-        '''<summary>
-        '''RadioField6Values control.
-        '''</summary>
-        Protected WithEvents RadioField6Values As Global.System.Web.UI.WebControls.TextBox
-
-        '''<summary>
-        '''RadioField6Settings control.
-        '''</summary>
-        Protected WithEvents RadioField6Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-        '''<summary>
-        '''GenericField7CheckBox control.
-        '''</summary>
-        Protected WithEvents GenericField7CheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-        '''<summary>
-        '''GenericField7Label control.
-        '''</summary>
-        Protected WithEvents GenericField7Label As Global.System.Web.UI.WebControls.Label
-
-        '''<summary>
-        '''GenericField7Textbox control.
-        '''</summary>
-        Protected WithEvents GenericField7Textbox As Global.System.Web.UI.WebControls.TextBox
-
-        '''<summary>
-        '''GenericField7RequiredCheckBox control.
-        '''</summary>
-        Protected WithEvents GenericField7RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-        '''<summary>
-        '''GenericField7EncryptCheckBox control.
-        '''</summary>
-        Protected WithEvents GenericField7EncryptCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-        '''<summary>
-        '''GenericField7HideColumnCheckBox control.
-        '''</summary>
-        Protected WithEvents GenericField7HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
         <Global.System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlSelectField6Values() As Global.System.Web.UI.WebControls.TextBox
             Dim __ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()

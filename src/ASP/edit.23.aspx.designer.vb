@@ -6,61 +6,6 @@ Namespace ASP
 Partial Public Class passwords_templates_edit_aspx
     Inherits Global.passwords_templates_edit
 
-    '''<summary>
-    '''PasswordField7Settings control.
-    '''</summary>
-    Protected WithEvents PasswordField7Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''SelectField7Values control.
-    '''</summary>
-    Protected WithEvents SelectField7Values As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''SelectField7Settings control.
-    '''</summary>
-    Protected WithEvents SelectField7Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''RadioField7Values control.
-    '''</summary>
-    Protected WithEvents RadioField7Values As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''RadioField7Settings control.
-    '''</summary>
-    Protected WithEvents RadioField7Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''GenericField8CheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField8CheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''GenericField8Label control.
-    '''</summary>
-    Protected WithEvents GenericField8Label As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''GenericField8Textbox control.
-    '''</summary>
-    Protected WithEvents GenericField8Textbox As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''GenericField8RequiredCheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField8RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''GenericField8EncryptCheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField8EncryptCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''GenericField8HideColumnCheckBox control.
-    '''</summary>
-    Protected WithEvents GenericField8HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
-
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlGenField7PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
         Dim comboBox As New Global.Telerik.Web.UI.RadComboBox()

@@ -7,26 +7,6 @@ Namespace ASP
 Partial Public Class passwords_templates_edit_aspx
     Inherits Global.passwords_templates_edit
 
-    '''<summary>
-    '''Image8 control.
-    '''</summary>
-    Protected WithEvents Image8 As Global.System.Web.UI.WebControls.Image
-    '''<summary>
-    '''Label8 control.
-    '''</summary>
-    Protected WithEvents Label8 As Global.System.Web.UI.WebControls.Label
-    '''<summary>
-    '''Image7 control.
-    '''</summary>
-    Protected WithEvents Image7 As Global.System.Web.UI.WebControls.Image
-    '''<summary>
-    '''AuthPassword control.
-    '''</summary>
-    Protected WithEvents AuthPassword As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    '''<summary>
-    '''Password control.
-    '''</summary>
-    Protected WithEvents Password As Global.System.Web.UI.WebControls.TextBox
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlCodePage() As Global.Telerik.Web.UI.RadComboBox

@@ -13,11 +13,6 @@ Partial Public Class passwords_templates_edit_aspx
     Private Shared __PageInspector_BeginRenderTracingMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("BeginRenderTracing")
     Private Shared __PageInspector_EndRenderTracingMethod As Global.System.Reflection.MethodInfo = __PageInspector_LoadHelper("EndRenderTracing")
 
-    '''<summary>
-    '''litHead control.
-    '''</summary>
-    Protected WithEvents litHead As Global.System.Web.UI.WebControls.Literal
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Public Sub New()
         MyBase.New()
@@ -56,19 +51,19 @@ Partial Public Class passwords_templates_edit_aspx
         End If
     End Function
 
-    Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+    Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
         If __PageInspector_SetTraceDataMethod IsNot Nothing Then
             __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
         End If
     End Sub
 
-    Private Sub __PageInspector_BeginRenderTracing(ByVal parameters As Object())
+    Private Sub __PageInspector_BeginRenderTracing(ByVal ParamArray parameters As Object())
         If __PageInspector_BeginRenderTracingMethod IsNot Nothing Then
             __PageInspector_BeginRenderTracingMethod.Invoke(Nothing, parameters)
         End If
     End Sub
 
-    Private Sub __PageInspector_EndRenderTracing(ByVal parameters As Object())
+    Private Sub __PageInspector_EndRenderTracing(ByVal ParamArray parameters As Object())
         If __PageInspector_EndRenderTracingMethod IsNot Nothing Then
             __PageInspector_EndRenderTracingMethod.Invoke(Nothing, parameters)
         End If

@@ -361,9 +361,9 @@ Namespace ASP
             ' Registers the files this page depends on. A change to any of them makes the page be
             ' rebuilt.
             AddWrappedFileDependencies(__fileDependencies)
-            ' With request validation disabled, posted values that contain markup reach this
-            ' page's handlers without being rejected by ASP.NET's request check.
-            ValidateRequestMode = ValidateRequestMode.Disabled
+            ' Request validation is off for this page through its <location> in web.config
+            ' (Mono's System.Web has no ValidateRequestMode), so posted values that contain markup
+            ' reach this page's handlers without being rejected by ASP.NET's request check.
         End Sub
 
         <DebuggerNonUserCode()>
