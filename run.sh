@@ -79,7 +79,7 @@ case "${1:-}" in
     port=$(free_port)
     serve "$port" "$(free_port)"
     SITE_URL="http://127.0.0.1:$port" DATABASE="$root/src/App_Data/App.db" \
-      mono tests/bin/nunit3-console.exe tests/bin/Tests.dll --noresult --work=.run
+      mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" tests/bin/Tests.dll --noresult --work=.run
     ;;
   start)
     install
