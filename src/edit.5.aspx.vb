@@ -160,10 +160,9 @@ Partial Class passwords_templates_edit
             Do While dr.Read
 
                 ' Each field is converted only when the requested setting differs from the flag in
-                ' the matching Encrypted control. Those controls must still hold the pre-save
-                ' state when this runs. If they are updated first, nothing is converted. If this
-                ' runs twice before they are updated, already-converted values are converted
-                ' again.
+                ' the matching Encrypted control, which still holds the pre-save state here. Once
+                ' every linked list is converted, the Encrypted controls take the new state, so a
+                ' second Save converts nothing again.
                 If GenericField1EncryptCheckBox.Checked <> GenericField1Encrypted.Checked Then
                     If GenericField1EncryptCheckBox.Checked = True Then
                         Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField1")
@@ -246,6 +245,9 @@ Partial Class passwords_templates_edit
 
             Loop
         End If
+        For n = 1 To 10
+            CType(FindControl("GenericField" & n & "Encrypted"), CheckBox).Checked = CType(FindControl("GenericField" & n & "EncryptCheckBox"), CheckBox).Checked
+        Next
 
         dr.Dispose()
         cmd.Dispose()

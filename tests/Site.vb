@@ -36,7 +36,7 @@ Public MustInherit Class SiteTest
     End Sub
 
     Protected Shared Function Sql(ByVal statements As String, ByVal ParamArray values As Object()) As DataTable
-        Using cn As New SqliteConnection("Data Source=" & Environment.GetEnvironmentVariable("DATABASE"))
+        Using cn As New SqliteConnection("Data Source=" & Environment.GetEnvironmentVariable("DATABASE") & ";Journal Mode=Wal")
             cn.Open()
             Using cmd As New SqliteCommand(statements, cn)
                 For Each value In values

@@ -45,7 +45,7 @@ Namespace Telerik.Web.UI
 
         Public Sub Alert(ByVal message As String)
             ScriptManager.RegisterStartupScript(Page, GetType(RadAjaxManager), "alert" & message.GetHashCode(),
-                "window.onload = function () { alert('" & HttpUtility.JavaScriptStringEncode(message) & "'); };", True)
+                "window.addEventListener('load', function () { alert('" & HttpUtility.JavaScriptStringEncode(message) & "'); });", True)
         End Sub
 
         Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
