@@ -128,8 +128,10 @@ Public Class Browser
         Return Element(id).HasAttribute("checked")
     End Function
 
+    ''' <summary>A disabled field, or a link button that can't be clicked (no href).</summary>
     Public Function IsDisabled(ByVal id As String) As Boolean
-        Return Element(id).HasAttribute("disabled")
+        Dim e = Element(id)
+        Return e.HasAttribute("disabled") OrElse (e.LocalName = "a" AndAlso Not e.HasAttribute("href"))
     End Function
 
     Public Function SelectedValue(ByVal id As String) As String
