@@ -15,7 +15,12 @@ install() {
 }
 
 build() {
-  dotnet build src/App.vbproj -nologo -v q
+  if [ ! -f src/App_JScript/jquery-3.4.1.min.js ]; then
+    npm install --no-save --no-package-lock --prefix .run/npm jquery@3.4.1
+    mkdir -p src/App_JScript
+    cp .run/npm/node_modules/jquery/dist/jquery.min.js src/App_JScript/jquery-3.4.1.min.js
+  fi
+  dotnet build src/App.vbproj -nologo -v q -clp:ErrorsOnly
 }
 
 # A fresh database from the schema, and the given extra SQL files.
@@ -73,7 +78,7 @@ case "${1:-}" in
   test)
     install
     build
-    dotnet build tests/Tests.vbproj -nologo -v q
+    dotnet build tests/Tests.vbproj -nologo -v q -clp:ErrorsOnly
     database
     trap stop EXIT
     port=$(free_port)

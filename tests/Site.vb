@@ -49,15 +49,20 @@ Public MustInherit Class SiteTest
         End Using
     End Function
 
-    ''' <summary>Signs in through the stand-in with the given session values and opens the editor.</summary>
-    Protected Shared Function OpenEditor(ByVal session As NameValueCollection, ByVal ParamArray changes As String()) As Browser
+    ''' <summary>The stand-in's sign-in with the given session values (after the changes: name, value), back to the editor.</summary>
+    Protected Shared Function SignIn(ByVal session As NameValueCollection, ByVal changes As String()) As String
         Dim values As New NameValueCollection(session)
         For i = 0 To changes.Length - 1 Step 2
             values(changes(i)) = changes(i + 1)
         Next
+        Return "/signin.aspx?" & String.Join("&", values.AllKeys.Select(Function(k) k & "=" & Uri.EscapeDataString(values(k)))) &
+               "&ReturnUrl=" & Uri.EscapeDataString(Editor)
+    End Function
+
+    ''' <summary>Signs in through the stand-in with the given session values and opens the editor.</summary>
+    Protected Shared Function OpenEditor(ByVal session As NameValueCollection, ByVal ParamArray changes As String()) As Browser
         Dim b As New Browser()
-        b.Get("/signin.aspx?" & String.Join("&", values.AllKeys.Select(Function(k) k & "=" & Uri.EscapeDataString(values(k)))) &
-              "&ReturnUrl=" & Uri.EscapeDataString(Editor))
+        b.Get(SignIn(session, changes))
         b.Get(Editor)
         Return b
     End Function

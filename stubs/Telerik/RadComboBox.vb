@@ -150,9 +150,23 @@ Namespace Telerik.Web.UI
             RaiseEvent SelectedIndexChanged(Me, New RadComboBoxSelectedIndexChangedEventArgs(SelectedItem.Text, oldText, SelectedItem.Value, oldValue))
         End Sub
 
+        ' The client side (RadComboBox.js) comes once, then each combo is created over its select.
+        Protected Overrides Sub OnPreRender(ByVal e As EventArgs)
+            MyBase.OnPreRender(e)
+            Using reader As New IO.StreamReader(GetType(RadComboBox).Assembly.GetManifestResourceStream("RadComboBox.js"))
+                ScriptManager.RegisterStartupScript(Page, GetType(RadComboBox), "RadComboBox.js", reader.ReadToEnd(), True)
+            End Using
+            Dim properties As New Dictionary(Of String, Object) From {{"autoPostBack", AutoPostBack}, {"uniqueID", UniqueID}}
+            If OnClientSelectedIndexChanging <> "" Then properties("onClientSelectedIndexChanging") = OnClientSelectedIndexChanging
+            If OnClientSelectedIndexChanged <> "" Then properties("onClientSelectedIndexChanged") = OnClientSelectedIndexChanged
+            If AutoPostBack Then Page.ClientScript.GetPostBackEventReference(Me, "")
+            ScriptManager.RegisterStartupScript(Page, GetType(RadComboBox), ClientID, String.Format(
+                "Sys.Application.add_init(function () {{ $create(Telerik.Web.UI.RadComboBox, {0}, null, null, $get('{1}')); }});",
+                New Script.Serialization.JavaScriptSerializer().Serialize(properties), ClientID), True)
+        End Sub
+
         Protected Overrides Sub AddAttributesToRender(ByVal writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
-            If AutoPostBack Then writer.AddAttribute(HtmlTextWriterAttribute.Onchange, Page.ClientScript.GetPostBackEventReference(Me, ""))
             MyBase.AddAttributesToRender(writer)
         End Sub
 
