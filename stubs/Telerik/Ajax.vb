@@ -35,18 +35,12 @@ Namespace Telerik.Web.UI
         Inherits List(Of AjaxSetting)
     End Class
 
-    Public Class RadAjaxManager
+    ''' <summary>A control that keeps the attributes its markup gives it, and renders none of them.</summary>
+    Public MustInherit Class AttributedControl
         Inherits Control
         Implements IAttributeAccessor
 
         Private ReadOnly _attributes As New Dictionary(Of String, String)
-
-        Public ReadOnly Property AjaxSettings As New AjaxSettingsCollection()
-
-        Public Sub Alert(ByVal message As String)
-            ScriptManager.RegisterStartupScript(Page, GetType(RadAjaxManager), "alert" & message.GetHashCode(),
-                "window.addEventListener('load', function () { alert('" & HttpUtility.JavaScriptStringEncode(message) & "'); });", True)
-        End Sub
 
         Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
             Return If(_attributes.ContainsKey(key), _attributes(key), Nothing)
@@ -54,6 +48,17 @@ Namespace Telerik.Web.UI
 
         Public Sub SetAttribute(ByVal key As String, ByVal value As String) Implements IAttributeAccessor.SetAttribute
             _attributes(key) = value
+        End Sub
+    End Class
+
+    Public Class RadAjaxManager
+        Inherits AttributedControl
+
+        Public ReadOnly Property AjaxSettings As New AjaxSettingsCollection()
+
+        Public Sub Alert(ByVal message As String)
+            ScriptManager.RegisterStartupScript(Page, GetType(RadAjaxManager), "alert" & message.GetHashCode(),
+                "window.addEventListener('load', function () { alert('" & HttpUtility.JavaScriptStringEncode(message) & "'); });", True)
         End Sub
     End Class
 

@@ -7,11 +7,9 @@ Imports System.Collections.Generic
 Namespace Telerik.Web.UI
 
     Public Class RadComboBoxItem
-        Inherits Control
-        Implements IAttributeAccessor
+        Inherits AttributedControl
 
         Private ReadOnly _style As New Style()
-        Private ReadOnly _attributes As New Dictionary(Of String, String)
 
         Public Sub New()
         End Sub
@@ -35,14 +33,6 @@ Namespace Telerik.Web.UI
                 Return _style.Font
             End Get
         End Property
-
-        Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
-            Return If(_attributes.ContainsKey(key), _attributes(key), Nothing)
-        End Function
-
-        Public Sub SetAttribute(ByVal key As String, ByVal value As String) Implements IAttributeAccessor.SetAttribute
-            _attributes(key) = value
-        End Sub
 
         Friend Function ToState() As Object()
             Return New Object() {Text, Value, ToolTip, Enabled, Selected, ImageUrl, IsSeparator, CssClass, Visible, Font.Italic}
