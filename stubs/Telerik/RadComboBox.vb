@@ -167,7 +167,6 @@ Namespace Telerik.Web.UI
                 writer.AddAttribute(HtmlTextWriterAttribute.Value, item.Value)
                 If item.ToolTip <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Title, item.ToolTip)
                 If item.CssClass <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Class, item.CssClass)
-                If item.ImageUrl <> "" Then writer.AddAttribute("data-image", ResolveUrl(item.ImageUrl))
                 If item.Font.Italic Then writer.AddStyleAttribute(HtmlTextWriterStyle.FontStyle, "italic")
                 If item Is selected Then writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected")
                 If Not item.Enabled OrElse item.IsSeparator Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
