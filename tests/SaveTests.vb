@@ -86,6 +86,20 @@ Public Class SaveTests
     End Sub
 
     <Test>
+    Public Sub AChangedFieldTypeEmptiesThatFieldInTheLinkedListsPasswords()
+        Sql("UPDATE PasswordLists SET GenericField1_Settings = 'True;False;Site;4;;;North,South;False;False', GenericField3_Settings = 'False;False;;1;;;;False;False'; " &
+            "UPDATE Passwords SET GenericField3 = 'A'")
+        Dim b = OpenEditor(Editing)
+        b.PostBack("SaveButton", "GenField1FieldType", "1")
+
+        Assert.That(b.Status, [Is].EqualTo(HttpStatusCode.OK), b.Html)
+        Dim p = Password()
+        Assert.That(p("GenericField1"), [Is].EqualTo(""))
+        Assert.That(p("GenericField3"), [Is].EqualTo("A"), "a field whose type did not change keeps its values")
+        Assert.That(Sql("SELECT GenericField1_Settings FROM PasswordLists").Rows(0)(0), Does.StartWith("True;False;Site;1;"))
+    End Sub
+
+    <Test>
     Public Sub TheEncryptFlagEncryptsAndDecryptsTheFieldOnce()
         Dim b = OpenEditor(Editing)
         b.PostBack("SaveButton", "GenericField1EncryptCheckBox", "on")

@@ -4,13 +4,32 @@ Namespace Passwordstate
 
     Public Class PasswordList
 
-        ''' <summary>Every password list linked to the template takes its settings and column settings.</summary>
+        ''' <summary>
+        ''' Every password list linked to the template takes its settings and column settings. A generic
+        ''' field whose type was set in a list and differs from the template's is first emptied in that
+        ''' list's passwords.
+        ''' </summary>
         Public Shared Sub UpdateLinkedPasswordLists(ByVal passwordListTemplateID As String)
-            Dim columns = PasswordListTemplate.SettingsColumns & ", " & PasswordListTemplate.ColumnSettingsColumns
-            Execute("UPDATE [PasswordLists] SET (" & columns & ") = (SELECT " & columns & " FROM [PasswordListTemplates] WHERE PasswordListTemplateID = ?) " &
-                    "WHERE PasswordListID IN (SELECT PasswordListID FROM [LinkedPasswordLists] WHERE PasswordListTemplateID = ?)",
-                    passwordListTemplateID, passwordListTemplateID)
+            Const Linked As String = "PasswordListID IN (SELECT PasswordListID FROM [LinkedPasswordLists] WHERE PasswordListTemplateID = ?)"
+            Dim template = PasswordListTemplate.QueryPasswordListTemplateColumnSettings(passwordListTemplateID).Rows(0)
+            For Each list As DataRow In Query("SELECT * FROM [PasswordLists] WHERE " & Linked, passwordListTemplateID).Rows
+                For i = 1 To 10
+                    Dim listType = FieldType(list("GenericField" & i & "_Settings"))
+                    If listType <> "" AndAlso listType <> FieldType(template("GenericField" & i & "_Settings")) Then
+                        Execute("UPDATE [Passwords] SET GenericField" & i & " = '' WHERE PasswordListID = ?", list("PasswordListID"))
+                    End If
+                Next
+            Next
+            Dim columns = (PasswordListTemplate.SettingsColumns & ", " & PasswordListTemplate.ColumnSettingsColumns).Split(","c).Select(Function(c) c.Trim())
+            Execute("UPDATE [PasswordLists] SET " & String.Join(", ", columns.Select(Function(c) c & " = t." & c)) & " FROM [PasswordListTemplates] t " &
+                    "WHERE t.PasswordListTemplateID = ? AND PasswordLists." & Linked, passwordListTemplateID, passwordListTemplateID)
         End Sub
+
+        ''' <summary>The field type, position 3 of a column's settings string; empty when not set.</summary>
+        Private Shared Function FieldType(ByVal settings As Object) As String
+            Dim values = settings.ToString().Split(";"c)
+            Return If(values.Length > 3, values(3), "")
+        End Function
 
         ''' <summary>Turns password resets and heartbeat checks off for every password in the list.</summary>
         Public Shared Sub DisableResetsAndHeartbeat(ByVal passwordListID As Integer)

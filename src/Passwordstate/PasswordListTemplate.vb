@@ -62,8 +62,8 @@ Namespace Passwordstate
         Public Shared Sub UpdatePasswordListTemplateColumnSettings(ByVal passwordListTemplateID As Integer, ByVal ParamArray settings As String())
             Dim values As New List(Of Object)(settings)
             values.Add(passwordListTemplateID)
-            Execute("UPDATE [PasswordListTemplates] SET (" & ColumnSettingsColumns & ") = (" & String.Join(", ", settings.Select(Function(s) "?")) &
-                    ") WHERE PasswordListTemplateID = ?", values.ToArray())
+            Execute("UPDATE [PasswordListTemplates] SET " & String.Join(", ", ColumnSettingsColumns.Split(","c).Select(Function(c) c.Trim() & " = ?")) &
+                    " WHERE PasswordListTemplateID = ?", values.ToArray())
         End Sub
 
     End Class
