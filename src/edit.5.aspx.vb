@@ -141,117 +141,117 @@ Partial Class passwords_templates_edit
         Dim strSQL As String = ""
         ' The OLE DB provider is prefixed here, so the configured connection string must not carry
         ' its own Provider entry.
-        Dim cn As OleDb.OleDbConnection = New OleDb.OleDbConnection("Provider=SQLNCLI11;" & ConfigurationManager.ConnectionStrings.Item("PasswordstateConnectionString").ConnectionString)
+        Using cn As OleDb.OleDbConnection = New OleDb.OleDbConnection("Provider=SQLNCLI11;" & ConfigurationManager.ConnectionStrings.Item("PasswordstateConnectionString").ConnectionString)
 
-        cn.Open()
-        strSQL = "SELECT LinkedPasswordLists.PasswordListID "
-        strSQL += "FROM [PasswordLists] "
-        ' The inner join drops link rows whose password list no longer exists in PasswordLists, so
-        ' only existing lists are converted.
-        strSQL += "INNER JOIN [LinkedPasswordLists] ON PasswordLists.PasswordListID = LinkedPasswordLists.PasswordListID "
-        strSQL += "WHERE (LinkedPasswordLists.PasswordListTemplateID = ?)"
-        Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(strSQL, cn)
-        ' OLE DB binds "?" placeholders by position, not by name, so the parameter order must
-        ' match the placeholder order in the SQL.
-        cmd.Parameters.AddWithValue("PasswordListTemplateID", Session("PasswordListTemplateID"))
-        Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
+            cn.Open()
+            strSQL = "SELECT LinkedPasswordLists.PasswordListID "
+            strSQL += "FROM [PasswordLists] "
+            ' The inner join drops link rows whose password list no longer exists in PasswordLists, so
+            ' only existing lists are converted.
+            strSQL += "INNER JOIN [LinkedPasswordLists] ON PasswordLists.PasswordListID = LinkedPasswordLists.PasswordListID "
+            strSQL += "WHERE (LinkedPasswordLists.PasswordListTemplateID = ?)"
+            Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(strSQL, cn)
+            ' OLE DB binds "?" placeholders by position, not by name, so the parameter order must
+            ' match the placeholder order in the SQL.
+            cmd.Parameters.AddWithValue("PasswordListTemplateID", Session("PasswordListTemplateID"))
+            Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
 
-        If dr.HasRows Then
-            Do While dr.Read
+            If dr.HasRows Then
+                Do While dr.Read
 
-                ' Each field is converted only when the requested setting differs from the flag in
-                ' the matching Encrypted control, which still holds the pre-save state here. Once
-                ' every linked list is converted, the Encrypted controls take the new state, so a
-                ' second Save converts nothing again.
-                If GenericField1EncryptCheckBox.Checked <> GenericField1Encrypted.Checked Then
-                    If GenericField1EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField1")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField1")
+                    ' Each field is converted only when the requested setting differs from the flag in
+                    ' the matching Encrypted control, which still holds the pre-save state here. Once
+                    ' every linked list is converted, the Encrypted controls take the new state, so a
+                    ' second Save converts nothing again.
+                    If GenericField1EncryptCheckBox.Checked <> GenericField1Encrypted.Checked Then
+                        If GenericField1EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField1")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField1")
+                        End If
                     End If
-                End If
 
-                If GenericField2EncryptCheckBox.Checked <> GenericField2Encrypted.Checked Then
-                    If GenericField2EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField2")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField2")
+                    If GenericField2EncryptCheckBox.Checked <> GenericField2Encrypted.Checked Then
+                        If GenericField2EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField2")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField2")
+                        End If
                     End If
-                End If
 
-                If GenericField3EncryptCheckBox.Checked <> GenericField3Encrypted.Checked Then
-                    If GenericField3EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField3")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField3")
+                    If GenericField3EncryptCheckBox.Checked <> GenericField3Encrypted.Checked Then
+                        If GenericField3EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField3")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField3")
+                        End If
                     End If
-                End If
 
-                If GenericField4EncryptCheckBox.Checked <> GenericField4Encrypted.Checked Then
-                    If GenericField4EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField4")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField4")
+                    If GenericField4EncryptCheckBox.Checked <> GenericField4Encrypted.Checked Then
+                        If GenericField4EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField4")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField4")
+                        End If
                     End If
-                End If
 
-                If GenericField5EncryptCheckBox.Checked <> GenericField5Encrypted.Checked Then
-                    If GenericField5EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField5")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField5")
+                    If GenericField5EncryptCheckBox.Checked <> GenericField5Encrypted.Checked Then
+                        If GenericField5EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField5")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField5")
+                        End If
                     End If
-                End If
 
-                If GenericField6EncryptCheckBox.Checked <> GenericField6Encrypted.Checked Then
-                    If GenericField6EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField6")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField6")
+                    If GenericField6EncryptCheckBox.Checked <> GenericField6Encrypted.Checked Then
+                        If GenericField6EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField6")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField6")
+                        End If
                     End If
-                End If
 
-                If GenericField7EncryptCheckBox.Checked <> GenericField7Encrypted.Checked Then
-                    If GenericField7EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField7")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField7")
+                    If GenericField7EncryptCheckBox.Checked <> GenericField7Encrypted.Checked Then
+                        If GenericField7EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField7")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField7")
+                        End If
                     End If
-                End If
 
-                If GenericField8EncryptCheckBox.Checked <> GenericField8Encrypted.Checked Then
-                    If GenericField8EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField8")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField8")
+                    If GenericField8EncryptCheckBox.Checked <> GenericField8Encrypted.Checked Then
+                        If GenericField8EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField8")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField8")
+                        End If
                     End If
-                End If
 
-                If GenericField9EncryptCheckBox.Checked <> GenericField9Encrypted.Checked Then
-                    If GenericField9EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField9")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField9")
+                    If GenericField9EncryptCheckBox.Checked <> GenericField9Encrypted.Checked Then
+                        If GenericField9EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField9")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField9")
+                        End If
                     End If
-                End If
 
-                If GenericField10EncryptCheckBox.Checked <> GenericField10Encrypted.Checked Then
-                    If GenericField10EncryptCheckBox.Checked = True Then
-                        Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField10")
-                    Else
-                        Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField10")
+                    If GenericField10EncryptCheckBox.Checked <> GenericField10Encrypted.Checked Then
+                        If GenericField10EncryptCheckBox.Checked = True Then
+                            Passwordstate.PasswordList.EncryptGenericFieldValues(dr("PasswordListID"), "GenericField10")
+                        Else
+                            Passwordstate.PasswordList.DecryptGenericFieldValues(dr("PasswordListID"), "GenericField10")
+                        End If
                     End If
-                End If
 
-            Loop
-        End If
-        For n = 1 To 10
-            CType(FindControl("GenericField" & n & "Encrypted"), CheckBox).Checked = CType(FindControl("GenericField" & n & "EncryptCheckBox"), CheckBox).Checked
-        Next
+                Loop
+            End If
+            For n = 1 To 10
+                CType(FindControl("GenericField" & n & "Encrypted"), CheckBox).Checked = CType(FindControl("GenericField" & n & "EncryptCheckBox"), CheckBox).Checked
+            Next
 
-        dr.Dispose()
-        cmd.Dispose()
-        cn.Dispose()
+            dr.Dispose()
+            cmd.Dispose()
+        End Using
 
     End Sub
 

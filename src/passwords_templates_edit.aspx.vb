@@ -18,21 +18,21 @@ Partial Class passwords_templates_edit
 
         Dim InvalidValues As Boolean = False
 
-        ' `Or` does not short-circuit, so both boxes are always read. If any of the twenty boxes
+        ' `Or` does not short-circuit, so all three boxes are always read. If any of the thirty boxes
         ' contains ";", nothing is saved and only the alert is shown.
-        If SelectField1Values.Text.Contains(";") Or RadioField1Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField2Values.Text.Contains(";") Or RadioField2Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField3Values.Text.Contains(";") Or RadioField3Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField4Values.Text.Contains(";") Or RadioField4Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField5Values.Text.Contains(";") Or RadioField5Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField6Values.Text.Contains(";") Or RadioField6Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField7Values.Text.Contains(";") Or RadioField7Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField8Values.Text.Contains(";") Or RadioField8Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField9Values.Text.Contains(";") Or RadioField9Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField10Values.Text.Contains(";") Or RadioField10Values.Text.Contains(";") Then InvalidValues = True
+        If SelectField1Values.Text.Contains(";") Or RadioField1Values.Text.Contains(";") Or GenericField1Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField2Values.Text.Contains(";") Or RadioField2Values.Text.Contains(";") Or GenericField2Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField3Values.Text.Contains(";") Or RadioField3Values.Text.Contains(";") Or GenericField3Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField4Values.Text.Contains(";") Or RadioField4Values.Text.Contains(";") Or GenericField4Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField5Values.Text.Contains(";") Or RadioField5Values.Text.Contains(";") Or GenericField5Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField6Values.Text.Contains(";") Or RadioField6Values.Text.Contains(";") Or GenericField6Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField7Values.Text.Contains(";") Or RadioField7Values.Text.Contains(";") Or GenericField7Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField8Values.Text.Contains(";") Or RadioField8Values.Text.Contains(";") Or GenericField8Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField9Values.Text.Contains(";") Or RadioField9Values.Text.Contains(";") Or GenericField9Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField10Values.Text.Contains(";") Or RadioField10Values.Text.Contains(";") Or GenericField10Textbox.Text.Contains(";") Then InvalidValues = True
 
         If InvalidValues Then
-            RadAjaxManager1.Alert("Please do not use semi-colons (;) for Select Lists and Radio Buttons.")
+            RadAjaxManager1.Alert("Please do not use semi-colons (;) for Field Names, Select Lists and Radio Buttons.")
         Else
             SaveTemplateSettings(False)
         End If
@@ -47,19 +47,19 @@ Partial Class passwords_templates_edit
 
         Dim InvalidValues As Boolean = False
 
-        If SelectField1Values.Text.Contains(";") Or RadioField1Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField2Values.Text.Contains(";") Or RadioField2Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField3Values.Text.Contains(";") Or RadioField3Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField4Values.Text.Contains(";") Or RadioField4Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField5Values.Text.Contains(";") Or RadioField5Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField6Values.Text.Contains(";") Or RadioField6Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField7Values.Text.Contains(";") Or RadioField7Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField8Values.Text.Contains(";") Or RadioField8Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField9Values.Text.Contains(";") Or RadioField9Values.Text.Contains(";") Then InvalidValues = True
-        If SelectField10Values.Text.Contains(";") Or RadioField10Values.Text.Contains(";") Then InvalidValues = True
+        If SelectField1Values.Text.Contains(";") Or RadioField1Values.Text.Contains(";") Or GenericField1Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField2Values.Text.Contains(";") Or RadioField2Values.Text.Contains(";") Or GenericField2Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField3Values.Text.Contains(";") Or RadioField3Values.Text.Contains(";") Or GenericField3Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField4Values.Text.Contains(";") Or RadioField4Values.Text.Contains(";") Or GenericField4Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField5Values.Text.Contains(";") Or RadioField5Values.Text.Contains(";") Or GenericField5Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField6Values.Text.Contains(";") Or RadioField6Values.Text.Contains(";") Or GenericField6Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField7Values.Text.Contains(";") Or RadioField7Values.Text.Contains(";") Or GenericField7Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField8Values.Text.Contains(";") Or RadioField8Values.Text.Contains(";") Or GenericField8Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField9Values.Text.Contains(";") Or RadioField9Values.Text.Contains(";") Or GenericField9Textbox.Text.Contains(";") Then InvalidValues = True
+        If SelectField10Values.Text.Contains(";") Or RadioField10Values.Text.Contains(";") Or GenericField10Textbox.Text.Contains(";") Then InvalidValues = True
 
         If InvalidValues Then
-            RadAjaxManager1.Alert("Please do not use semi-colons (;) for Select Lists and Radio Buttons.")
+            RadAjaxManager1.Alert("Please do not use semi-colons (;) for Field Names, Select Lists and Radio Buttons.")
         Else
             SaveTemplateSettings(True)
         End If
@@ -121,49 +121,50 @@ Partial Class passwords_templates_edit
             ' The provider name is prepended to the configured connection string, so that string
             ' must not contain its own Provider entry.
             sqlConnection = New OleDbConnection("Provider=SQLNCLI11;" + ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            sqlConnection.Open()
+            Using sqlConnection
+                sqlConnection.Open()
 
-            sql = "SELECT LinkedPasswordLists.PasswordListID, PasswordLists.PasswordList "
-            sql += "FROM [PasswordLists] "
-            sql += "INNER JOIN [LinkedPasswordLists] ON PasswordLists.PasswordListID = LinkedPasswordLists.PasswordListID "
-            ' OleDb parameters are positional. The name given to AddWithValue is not used to bind,
-            ' so the "?" placeholders and the added parameters must stay in the same order.
-            sql += "WHERE (LinkedPasswordLists.PasswordListTemplateID = ?)"
+                sql = "SELECT LinkedPasswordLists.PasswordListID, PasswordLists.PasswordList "
+                sql += "FROM [PasswordLists] "
+                sql += "INNER JOIN [LinkedPasswordLists] ON PasswordLists.PasswordListID = LinkedPasswordLists.PasswordListID "
+                ' OleDb parameters are positional. The name given to AddWithValue is not used to bind,
+                ' so the "?" placeholders and the added parameters must stay in the same order.
+                sql += "WHERE (LinkedPasswordLists.PasswordListTemplateID = ?)"
 
-            sqlCommand = New OleDbCommand(sql, sqlConnection)
-            sqlCommand.Parameters.AddWithValue("PasswordListTemplateID", Session("PasswordListTemplateID"))
+                sqlCommand = New OleDbCommand(sql, sqlConnection)
+                sqlCommand.Parameters.AddWithValue("PasswordListTemplateID", Session("PasswordListTemplateID"))
 
-            dbResults = sqlCommand.ExecuteReader()
+                dbResults = sqlCommand.ExecuteReader()
 
-            If dbResults.HasRows Then
+                If dbResults.HasRows Then
 
-                Do While dbResults.Read()
+                    Do While dbResults.Read()
 
-                    If EnablePasswordResetSchedule.Checked Then
-                        ' The Boolean is compared with the string "True", which VB converts to
-                        ' True. When the schedule is on, rotation is enabled only for lists whose
-                        ' template allows password resets. When it is off, rotation is disabled
-                        ' for every linked list whatever the reset setting.
-                        If PasswordResetEnabled.Checked = ("True") Then
-                            Passwordstate.Password.ApplyAutomaticPasswordRotationSettings(dbResults("PasswordListID"), "Enable", EnablePasswordResetSchedule.Checked, AutomaticPasswordResetTime, AddDaysToExpiryDate.Text)
+                        If EnablePasswordResetSchedule.Checked Then
+                            ' The Boolean is compared with the string "True", which VB converts to
+                            ' True. When the schedule is on, rotation is enabled only for lists whose
+                            ' template allows password resets. When it is off, rotation is disabled
+                            ' for every linked list whatever the reset setting.
+                            If PasswordResetEnabled.Checked = ("True") Then
+                                Passwordstate.Password.ApplyAutomaticPasswordRotationSettings(dbResults("PasswordListID"), "Enable", EnablePasswordResetSchedule.Checked, AutomaticPasswordResetTime, AddDaysToExpiryDate.Text)
+                            End If
+                        Else
+                            Passwordstate.Password.ApplyAutomaticPasswordRotationSettings(dbResults("PasswordListID"), "Disable", "", "", "")
                         End If
-                    Else
-                        Passwordstate.Password.ApplyAutomaticPasswordRotationSettings(dbResults("PasswordListID"), "Disable", "", "", "")
-                    End If
 
-                    ' This runs inside the changed-schedule block only, so resets and heartbeat
-                    ' are disabled on linked lists just when the schedule checkbox was toggled.
-                    If Not PasswordResetEnabled.Checked Then
-                        Passwordstate.PasswordList.DisableResetsAndHeartbeat(dbResults("PasswordListID"))
-                    End If
+                        ' This runs inside the changed-schedule block only, so resets and heartbeat
+                        ' are disabled on linked lists just when the schedule checkbox was toggled.
+                        If Not PasswordResetEnabled.Checked Then
+                            Passwordstate.PasswordList.DisableResetsAndHeartbeat(dbResults("PasswordListID"))
+                        End If
 
-                Loop
+                    Loop
 
-            End If
+                End If
 
-            dbResults.Dispose()
-            sqlCommand.Dispose()
-            sqlConnection.Dispose()
+                dbResults.Dispose()
+                sqlCommand.Dispose()
+            End Using
 
         End If
 

@@ -46,14 +46,16 @@ Public Class SaveTests
     End Sub
 
     <Test>
-    Public Sub ASemicolonInAnOptionsBoxIsRefusedWithAnAlert()
+    Public Sub ASemicolonInAFieldNameOrOptionsBoxIsRefusedWithAnAlert()
         For Each button In {"SaveButton", "SaveCloseButton"}
-            Dim b = OpenEditor(Editing)
-            b.PostBack(button, "PasswordList", "Not Stored", "GenField2FieldType", "5", "RadioField2Values", "Yes;No")
+            For Each box In {"RadioField2Values", "GenericField2Textbox"}
+                Dim b = OpenEditor(Editing)
+                b.PostBack(button, "PasswordList", "Not Stored", "GenField2FieldType", "5", box, "Yes;No")
 
-            Assert.That(b.Html, Does.Contain("alert('Please do not use semi-colons (;) for Select Lists and Radio Buttons.')"))
-            Assert.That(b.Html, Does.Not.Contain("TemplateSettingsSaved('"))
-            Assert.That(Template()("PasswordList"), [Is].EqualTo("Network Devices"))
+                Assert.That(b.Html, Does.Contain("alert('Please do not use semi-colons (;) for Field Names, Select Lists and Radio Buttons.')"))
+                Assert.That(b.Html, Does.Not.Contain("TemplateSettingsSaved('"))
+                Assert.That(Template()("PasswordList"), [Is].EqualTo("Network Devices"))
+            Next
         Next
     End Sub
 
