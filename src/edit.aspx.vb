@@ -9,6 +9,9 @@ Imports Passwordstate
 Partial Public Class passwords_templates_edit
     Inherits System.Web.UI.Page
 
+    Public Sub New()
+    End Sub
+
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not Page.IsPostBack Then
             Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)

@@ -1,4 +1,0 @@
-Partial Public Class passwords_templates_edit
-    Inherits System.Web.UI.Page
-
-End Class
