@@ -34,21 +34,21 @@ Partial Class passwords_templates_edit
             ' so a file ending in ".Png" is not offered.
             If (strValidExtensions.IndexOf(fi.Extension) >= 0) Then
                 Dim cboItem As New Telerik.Web.UI.RadComboBoxItem
-                cboItem.Text = fi.Name.ToString.ToLower
-                cboItem.Value = fi.Name.ToString.ToLower
+                cboItem.Text = fi.Name.ToLower
+                cboItem.Value = fi.Name.ToLower
 
                 ' The comparison is case-insensitive, and item values are stored in lower case.
-                ' strImageFileName must not be Nothing, because calling ToString on it would
+                ' strImageFileName must not be Nothing, because calling ToLower on it would
                 ' throw.
-                If strImageFileName.ToString.ToLower = fi.Name.ToString.ToLower Then
+                If strImageFileName.ToLower = fi.Name.ToLower Then
                     cboItem.Selected = True
-                    NodeImage.ImageUrl = "/images/LookupImages/" & fi.Name.ToString.ToLower
+                    NodeImage.ImageUrl = "/images/LookupImages/" & fi.Name.ToLower
                     blnImageSelected = True
                 Else
                     cboItem.Selected = False
                 End If
 
-                cboItem.ImageUrl = "/images/LookupImages/" & fi.Name.ToString.ToLower
+                cboItem.ImageUrl = "/images/LookupImages/" & fi.Name.ToLower
 
                 ' Inserting from index 1 keeps whatever entry sits at index 0 first, so the combo
                 ' box must already hold one item. Later files are inserted after earlier ones, so

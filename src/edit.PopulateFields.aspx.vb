@@ -8,7 +8,7 @@ Partial Public Class passwords_templates_edit
 
     Public Sub PopulateFields()
 
-        Dim securePassword As String()
+        Dim resetTime As String()
 
         Dim dt As DataTable = New DataTable()
 
@@ -32,7 +32,7 @@ Partial Public Class passwords_templates_edit
         If dt.Rows.Count = 0 Then
             ' Records the page path and method name in session so the error page can say where the
             ' lookup failed.
-            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString
+            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Passing False means no ThreadAbortException is thrown and the rest of the page
             ' lifecycle still runs, so callers must not rely on execution stopping here.
             Response.Redirect("/error/recordnotfound.aspx", False)
@@ -170,9 +170,9 @@ Partial Public Class passwords_templates_edit
                 ' PasswordResetSchedule is expected as "hour:minute", e.g. "02:30" splits into
                 ' "02" and "30". A value with no colon has no index 1 and throws on the minute
                 ' line.
-                securePassword = dr("PasswordResetSchedule").Split(New Char() {":"c})
-                AG_HourRadComboBox.SelectedValue = securePassword(0)
-                AG_MinuteRadComboBox.SelectedValue = securePassword(1)
+                resetTime = dr("PasswordResetSchedule").Split(New Char() {":"c})
+                AG_HourRadComboBox.SelectedValue = resetTime(0)
+                AG_MinuteRadComboBox.SelectedValue = resetTime(1)
 
                 AddDaysToExpiryDate.Text = CStr(dr("AddDaysToExpiryDate"))
             Next
@@ -188,7 +188,7 @@ Partial Public Class passwords_templates_edit
 
         ' With no policies, the redirect is issued and none of the strength dropdowns are filled.
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString
+            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             ' The same table fills the main dropdown and all ten GenField dropdowns. Each control
@@ -218,7 +218,7 @@ Partial Public Class passwords_templates_edit
         ' With no generators, the redirect is issued, but the stored generator ID is still applied
         ' below.
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString
+            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             FillRadComboBox(PasswordGeneratorComboBox, dt, "GeneratorName", "PasswordGeneratorID", "GeneratorDescription")
@@ -259,7 +259,6 @@ Partial Public Class passwords_templates_edit
             radComboBox.ID = "GenField2PasswordGenerator" Or
             radComboBox.ID = "GenField3PasswordGenerator" Or
             radComboBox.ID = "GenField4PasswordGenerator" Or
-            radComboBox.ID = "GenField4PasswordGenerator" Or
             radComboBox.ID = "GenField5PasswordGenerator" Or
             radComboBox.ID = "GenField6PasswordGenerator" Or
             radComboBox.ID = "GenField7PasswordGenerator" Or
@@ -295,7 +294,7 @@ Partial Public Class passwords_templates_edit
             radComboBox.Items.Add(Item)
 
 
-            Math.Max(System.Threading.Interlocked.Increment(i), i - 1)
+            i += 1
         End While
     End Sub
 End Class

@@ -176,7 +176,7 @@ Partial Class passwords_templates_edit
         Javascript = "TemplateSettingsSaved('" & Redirect & "');"
         ' With the same type and key, ASP.NET emits only the first registration per request. True
         ' wraps the code in script tags.
-        ScriptManager.RegisterStartupScript(Page, Page.GetType(), "RunJavascript", Javascript.ToString(), True)
+        ScriptManager.RegisterStartupScript(Page, Page.GetType(), "RunJavascript", Javascript, True)
 
     End Sub
 

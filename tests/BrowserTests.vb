@@ -2,7 +2,7 @@ Imports OpenQA.Selenium
 Imports OpenQA.Selenium.Chrome
 Imports OpenQA.Selenium.Support.UI
 
-''' <summary>Job 8: the page in headless Chromium, through Debian's chromium and chromedriver.</summary>
+''' <summary>The page in headless Chromium, through Debian's chromium and chromedriver.</summary>
 Public Class BrowserTests
     Inherits SiteTest
 

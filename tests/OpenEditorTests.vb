@@ -1,4 +1,4 @@
-''' <summary>Job 1: opening the editor for a template.</summary>
+''' <summary>Opening the editor for a template.</summary>
 Public Class OpenEditorTests
     Inherits SiteTest
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 4 to 7: Cancel, the image list and the two reset check boxes.</summary>
+''' <summary>Cancel, the image list and the two reset check boxes.</summary>
 Public Class PostBackTests
     Inherits SiteTest
 

@@ -1,6 +1,6 @@
 Imports Mono.Data.Sqlite
 
-''' <summary>Jobs 2 and 3: Save and Save &amp; Close.</summary>
+''' <summary>Save and Save &amp; Close.</summary>
 Public Class SaveTests
     Inherits SiteTest
 
