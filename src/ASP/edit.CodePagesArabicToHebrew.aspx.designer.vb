@@ -14,13 +14,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Arabic (Mac)"
-        __ctrl.Value = "x-mac-arabic"
-        __ctrl.ToolTip = "CodePage = x-mac-arabic"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 46037, 102, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Arabic (Mac)"
+        ctrl.Value = "x-mac-arabic"
+        ctrl.ToolTip = "CodePage = x-mac-arabic"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46037, 102, False})
         Return ctrl
     End Function
 
@@ -36,13 +34,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Arabic (Windows)"
-        __ctrl.Value = "windows-1256"
-        __ctrl.ToolTip = "CodePage = windows-1256"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 46197, 106, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Arabic (Windows)"
+        ctrl.Value = "windows-1256"
+        ctrl.ToolTip = "CodePage = windows-1256"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46197, 106, False})
         Return ctrl
     End Function
 
@@ -58,13 +54,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Baltic (DOS)"
-        __ctrl.Value = "ibm775"
-        __ctrl.ToolTip = "CodePage = ibm775"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 46361, 90, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Baltic (DOS)"
+        ctrl.Value = "ibm775"
+        ctrl.ToolTip = "CodePage = ibm775"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46361, 90, False})
         Return ctrl
     End Function
 
@@ -80,13 +74,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Baltic (ISO)"
-        __ctrl.Value = "iso-8859-4"
-        __ctrl.ToolTip = "CodePage = iso-8859-4"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 46509, 98, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Baltic (ISO)"
+        ctrl.Value = "iso-8859-4"
+        ctrl.ToolTip = "CodePage = iso-8859-4"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46509, 98, False})
         Return ctrl
     End Function
 
@@ -102,13 +94,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Baltic (Windows)"
-        __ctrl.Value = "windows-1257"
-        __ctrl.ToolTip = "CodePage = windows-1257"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 46665, 106, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Baltic (Windows)"
+        ctrl.Value = "windows-1257"
+        ctrl.ToolTip = "CodePage = windows-1257"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46665, 106, False})
         Return ctrl
     End Function
 
@@ -124,13 +114,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Central European (DOS)"
-        __ctrl.Value = "ibm852"
-        __ctrl.ToolTip = "CodePage = ibm852"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 46829, 100, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Central European (DOS)"
+        ctrl.Value = "ibm852"
+        ctrl.ToolTip = "CodePage = ibm852"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46829, 100, False})
         Return ctrl
     End Function
 
@@ -146,13 +134,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Central European (ISO)"
-        __ctrl.Value = "iso-8859-2"
-        __ctrl.ToolTip = "CodePage = iso-8859-2"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 46987, 108, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Central European (ISO)"
+        ctrl.Value = "iso-8859-2"
+        ctrl.ToolTip = "CodePage = iso-8859-2"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46987, 108, False})
         Return ctrl
     End Function
 
@@ -168,13 +154,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Central European (Mac)"
-        __ctrl.Value = "x-mac-ce"
-        __ctrl.ToolTip = "CodePage = x-mac-ce"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 47153, 104, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Central European (Mac)"
+        ctrl.Value = "x-mac-ce"
+        ctrl.ToolTip = "CodePage = x-mac-ce"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47153, 104, False})
         Return ctrl
     End Function
 
@@ -190,13 +174,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Central European (Windows)"
-        __ctrl.Value = "windows-1250"
-        __ctrl.ToolTip = "CodePage = windows-1250"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 47315, 116, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Central European (Windows)"
+        ctrl.Value = "windows-1250"
+        ctrl.ToolTip = "CodePage = windows-1250"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47315, 116, False})
         Return ctrl
     End Function
 
@@ -212,13 +194,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Simplified (EUC)"
-        __ctrl.Value = "EUC-CN"
-        __ctrl.ToolTip = "CodePage = EUC-CN"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 47489, 102, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Simplified (EUC)"
+        ctrl.Value = "EUC-CN"
+        ctrl.ToolTip = "CodePage = EUC-CN"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47489, 102, False})
         Return ctrl
     End Function
 
@@ -234,13 +214,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Simplified (GB18030)"
-        __ctrl.Value = "GB18030"
-        __ctrl.ToolTip = "CodePage = GB18030"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 47649, 108, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Simplified (GB18030)"
+        ctrl.Value = "GB18030"
+        ctrl.ToolTip = "CodePage = GB18030"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47649, 108, False})
         Return ctrl
     End Function
 
@@ -256,13 +234,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Simplified (GB2312)"
-        __ctrl.Value = "gb2312"
-        __ctrl.ToolTip = "CodePage = gb2312"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 47815, 105, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Simplified (GB2312)"
+        ctrl.Value = "gb2312"
+        ctrl.ToolTip = "CodePage = gb2312"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47815, 105, False})
         Return ctrl
     End Function
 
@@ -278,13 +254,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Simplified (GB2312-80)"
-        __ctrl.Value = "x-cp20936"
-        __ctrl.ToolTip = "CodePage = x-cp20936"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 47978, 114, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Simplified (GB2312-80)"
+        ctrl.Value = "x-cp20936"
+        ctrl.ToolTip = "CodePage = x-cp20936"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 47978, 114, False})
         Return ctrl
     End Function
 
@@ -300,13 +274,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Simplified (HZ)"
-        __ctrl.Value = "hz-gb-2312"
-        __ctrl.ToolTip = "CodePage = hz-gb-2312"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 48150, 109, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Simplified (HZ)"
+        ctrl.Value = "hz-gb-2312"
+        ctrl.ToolTip = "CodePage = hz-gb-2312"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48150, 109, False})
         Return ctrl
     End Function
 
@@ -322,13 +294,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Simplified (ISO-2022)"
-        __ctrl.Value = "x-cp50227"
-        __ctrl.ToolTip = "CodePage = x-cp50227"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 48317, 113, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Simplified (ISO-2022)"
+        ctrl.Value = "x-cp50227"
+        ctrl.ToolTip = "CodePage = x-cp50227"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48317, 113, False})
         Return ctrl
     End Function
 
@@ -344,13 +314,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Simplified (Mac)"
-        __ctrl.Value = "x-mac-chinesesimp"
-        __ctrl.ToolTip = "CodePage = x-mac-chinesesimp"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 48488, 124, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Simplified (Mac)"
+        ctrl.Value = "x-mac-chinesesimp"
+        ctrl.ToolTip = "CodePage = x-mac-chinesesimp"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48488, 124, False})
         Return ctrl
     End Function
 
@@ -366,13 +334,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Traditional (Big5)"
-        __ctrl.Value = "big5"
-        __ctrl.ToolTip = "CodePage = big5"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 48670, 100, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Traditional (Big5)"
+        ctrl.Value = "big5"
+        ctrl.ToolTip = "CodePage = big5"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48670, 100, False})
         Return ctrl
     End Function
 
@@ -388,13 +354,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Traditional (CNS)"
-        __ctrl.Value = "x-Chinese-CNS"
-        __ctrl.ToolTip = "CodePage = x-Chinese-CNS"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 48828, 117, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Traditional (CNS)"
+        ctrl.Value = "x-Chinese-CNS"
+        ctrl.ToolTip = "CodePage = x-Chinese-CNS"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 48828, 117, False})
         Return ctrl
     End Function
 
@@ -410,13 +374,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Traditional (Eten)"
-        __ctrl.Value = "x-Chinese-Eten"
-        __ctrl.ToolTip = "CodePage = x-Chinese-Eten"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49003, 120, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Traditional (Eten)"
+        ctrl.Value = "x-Chinese-Eten"
+        ctrl.ToolTip = "CodePage = x-Chinese-Eten"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49003, 120, False})
         Return ctrl
     End Function
 
@@ -432,13 +394,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Chinese Traditional (Mac)"
-        __ctrl.Value = "x-mac-chinesetrad"
-        __ctrl.ToolTip = "CodePage = x-mac-chinesetrad"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49181, 125, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Chinese Traditional (Mac)"
+        ctrl.Value = "x-mac-chinesetrad"
+        ctrl.ToolTip = "CodePage = x-mac-chinesetrad"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49181, 125, False})
         Return ctrl
     End Function
 
@@ -454,13 +414,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Croatian (Mac)"
-        __ctrl.Value = "x-mac-croatian"
-        __ctrl.ToolTip = "CodePage = x-mac-croatian"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49364, 108, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Croatian (Mac)"
+        ctrl.Value = "x-mac-croatian"
+        ctrl.ToolTip = "CodePage = x-mac-croatian"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49364, 108, False})
         Return ctrl
     End Function
 
@@ -476,13 +434,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Cyrillic (DOS)"
-        __ctrl.Value = "cp866"
-        __ctrl.ToolTip = "CodePage = cp866"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49530, 90, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Cyrillic (DOS)"
+        ctrl.Value = "cp866"
+        ctrl.ToolTip = "CodePage = cp866"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49530, 90, False})
         Return ctrl
     End Function
 
@@ -498,13 +454,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Cyrillic (ISO)"
-        __ctrl.Value = "iso-8859-5"
-        __ctrl.ToolTip = "CodePage = iso-8859-5"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49678, 100, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Cyrillic (ISO)"
+        ctrl.Value = "iso-8859-5"
+        ctrl.ToolTip = "CodePage = iso-8859-5"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49678, 100, False})
         Return ctrl
     End Function
 
@@ -520,13 +474,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Cyrillic (KOI8-R)"
-        __ctrl.Value = "koi8-r"
-        __ctrl.ToolTip = "CodePage = koi8-r"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49836, 95, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Cyrillic (KOI8-R)"
+        ctrl.Value = "koi8-r"
+        ctrl.ToolTip = "CodePage = koi8-r"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49836, 95, False})
         Return ctrl
     End Function
 
@@ -542,13 +494,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Cyrillic (KOI8-U)"
-        __ctrl.Value = "koi8-u"
-        __ctrl.ToolTip = "CodePage = koi8-u"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49989, 95, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Cyrillic (KOI8-U)"
+        ctrl.Value = "koi8-u"
+        ctrl.ToolTip = "CodePage = koi8-u"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 49989, 95, False})
         Return ctrl
     End Function
 
@@ -564,13 +514,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Cyrillic (Mac)"
-        __ctrl.Value = "x-mac-cyrillic"
-        __ctrl.ToolTip = "CodePage = x-mac-cyrillic"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50142, 108, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Cyrillic (Mac)"
+        ctrl.Value = "x-mac-cyrillic"
+        ctrl.ToolTip = "CodePage = x-mac-cyrillic"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50142, 108, False})
         Return ctrl
     End Function
 
@@ -586,13 +534,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Cyrillic (Windows)"
-        __ctrl.Value = "windows-1251"
-        __ctrl.ToolTip = "CodePage = windows-1251"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50308, 108, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Cyrillic (Windows)"
+        ctrl.Value = "windows-1251"
+        ctrl.ToolTip = "CodePage = windows-1251"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50308, 108, False})
         Return ctrl
     End Function
 
@@ -608,13 +554,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Estonian (ISO)"
-        __ctrl.Value = "iso-8859-13"
-        __ctrl.ToolTip = "CodePage = iso-8859-13"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50474, 102, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Estonian (ISO)"
+        ctrl.Value = "iso-8859-13"
+        ctrl.ToolTip = "CodePage = iso-8859-13"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50474, 102, False})
         Return ctrl
     End Function
 
@@ -630,13 +574,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Europa"
-        __ctrl.Value = "x-Europa"
-        __ctrl.ToolTip = "CodePage = x-Europa"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50634, 88, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Europa"
+        ctrl.Value = "x-Europa"
+        ctrl.ToolTip = "CodePage = x-Europa"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50634, 88, False})
         Return ctrl
     End Function
 
@@ -652,13 +594,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "French Canadian (DOS)"
-        __ctrl.Value = "IBM863"
-        __ctrl.ToolTip = "CodePage = IBM863"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50780, 99, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "French Canadian (DOS)"
+        ctrl.Value = "IBM863"
+        ctrl.ToolTip = "CodePage = IBM863"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50780, 99, False})
         Return ctrl
     End Function
 
@@ -674,13 +614,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "German (IA5)"
-        __ctrl.Value = "x-IA5-German"
-        __ctrl.ToolTip = "CodePage = x-IA5-German"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50937, 102, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "German (IA5)"
+        ctrl.Value = "x-IA5-German"
+        ctrl.ToolTip = "CodePage = x-IA5-German"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 50937, 102, False})
         Return ctrl
     End Function
 
@@ -696,13 +634,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Greek (DOS)"
-        __ctrl.Value = "ibm737"
-        __ctrl.ToolTip = "CodePage = ibm737"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51097, 89, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Greek (DOS)"
+        ctrl.Value = "ibm737"
+        ctrl.ToolTip = "CodePage = ibm737"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 51097, 89, False})
         Return ctrl
     End Function
 
@@ -718,13 +654,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Greek (ISO)"
-        __ctrl.Value = "iso-8859-7"
-        __ctrl.ToolTip = "CodePage = iso-8859-7"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51244, 97, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Greek (ISO)"
+        ctrl.Value = "iso-8859-7"
+        ctrl.ToolTip = "CodePage = iso-8859-7"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 51244, 97, False})
         Return ctrl
     End Function
 
@@ -740,13 +674,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Greek (Mac)"
-        __ctrl.Value = "x-mac-greek"
-        __ctrl.ToolTip = "CodePage = x-mac-greek"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51399, 99, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Greek (Mac)"
+        ctrl.Value = "x-mac-greek"
+        ctrl.ToolTip = "CodePage = x-mac-greek"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 51399, 99, False})
         Return ctrl
     End Function
 
@@ -762,13 +694,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Greek (Windows)"
-        __ctrl.Value = "windows-1253"
-        __ctrl.ToolTip = "CodePage = windows-1253"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51556, 105, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Greek (Windows)"
+        ctrl.Value = "windows-1253"
+        ctrl.ToolTip = "CodePage = windows-1253"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 51556, 105, False})
         Return ctrl
     End Function
 
@@ -784,13 +714,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Greek, Modern (DOS)"
-        __ctrl.Value = "ibm869"
-        __ctrl.ToolTip = "CodePage = ibm869"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51719, 97, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Greek, Modern (DOS)"
+        ctrl.Value = "ibm869"
+        ctrl.ToolTip = "CodePage = ibm869"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 51719, 97, False})
         Return ctrl
     End Function
 
@@ -806,13 +734,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Hebrew (DOS)"
-        __ctrl.Value = "DOS-862"
-        __ctrl.ToolTip = "CodePage = DOS-862"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51874, 92, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Hebrew (DOS)"
+        ctrl.Value = "DOS-862"
+        ctrl.ToolTip = "CodePage = DOS-862"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 51874, 92, False})
         Return ctrl
     End Function
 
@@ -828,13 +754,11 @@ Partial Public Class passwords_templates_edit_aspx
 
         ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        __ctrl = ctrl
-        __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "Hebrew (ISO-Logical)"
-        __ctrl.Value = "iso-8859-8-I"
-        __ctrl.ToolTip = "CodePage = iso-8859-8-I"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52024, 110, False})
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.Text = "Hebrew (ISO-Logical)"
+        ctrl.Value = "iso-8859-8-I"
+        ctrl.ToolTip = "CodePage = iso-8859-8-I"
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 52024, 110, False})
         Return ctrl
     End Function
 

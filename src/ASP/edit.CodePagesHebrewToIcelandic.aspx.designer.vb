@@ -17,7 +17,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control104
         __ctrl.Text = "Hebrew (ISO-Visual)"
 
         __ctrl.Value = "iso-8859-8"
@@ -44,7 +43,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control105
         __ctrl.Text = "Hebrew (Mac)"
 
         __ctrl.Value = "x-mac-hebrew"
@@ -71,7 +69,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control106
         __ctrl.Text = "Hebrew (Windows)"
 
         __ctrl.Value = "windows-1255"
@@ -98,7 +95,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control107
         __ctrl.Text = "IBM EBCDIC (Arabic)"
 
         __ctrl.Value = "IBM420"
@@ -125,7 +121,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control108
         __ctrl.Text = "IBM EBCDIC (Cyrillic Russian)"
 
         __ctrl.Value = "IBM880"
@@ -152,7 +147,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control109
         __ctrl.Text = "IBM EBCDIC (Cyrillic Serbian-Bulgarian)"
 
         __ctrl.Value = "cp1025"
@@ -179,7 +173,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control110
         __ctrl.Text = "IBM EBCDIC (Denmark-Norway)"
 
         __ctrl.Value = "IBM277"
@@ -206,7 +199,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control111
         __ctrl.Text = "IBM EBCDIC (Denmark-Norway-Euro)"
 
         __ctrl.Value = "IBM01142"
@@ -233,7 +225,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control112
         __ctrl.Text = "IBM EBCDIC (Finland-Sweden)"
 
         __ctrl.Value = "IBM278"
@@ -260,7 +251,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control113
         __ctrl.Text = "IBM EBCDIC (Finland-Sweden-Euro)"
 
         __ctrl.Value = "IBM01143"
@@ -287,7 +277,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control114
         __ctrl.Text = "IBM EBCDIC (France)"
 
         __ctrl.Value = "IBM297"
@@ -314,7 +303,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control115
         __ctrl.Text = "IBM EBCDIC (France-Euro)"
 
         __ctrl.Value = "IBM01147"
@@ -341,7 +329,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control116
         __ctrl.Text = "IBM EBCDIC (Germany)"
 
         __ctrl.Value = "IBM273"
@@ -368,7 +355,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control117
         __ctrl.Text = "IBM EBCDIC (Germany-Euro)"
 
         __ctrl.Value = "IBM01141"
@@ -395,7 +381,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control118
         __ctrl.Text = "IBM EBCDIC (Greek Modern)"
 
         __ctrl.Value = "cp875"
@@ -422,7 +407,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control119
         __ctrl.Text = "IBM EBCDIC (Greek)"
 
         __ctrl.Value = "IBM423"
@@ -449,7 +433,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control120
         __ctrl.Text = "IBM EBCDIC (Hebrew)"
 
         __ctrl.Value = "IBM424"
@@ -476,7 +459,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control121
         __ctrl.Text = "IBM EBCDIC (Icelandic)"
 
         __ctrl.Value = "IBM871"
@@ -503,7 +485,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control122
         __ctrl.Text = "IBM EBCDIC (Icelandic-Euro)"
 
         __ctrl.Value = "IBM01149"
@@ -530,7 +511,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control123
         __ctrl.Text = "IBM EBCDIC (International)"
 
         __ctrl.Value = "IBM500"
@@ -557,7 +537,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control124
         __ctrl.Text = "IBM EBCDIC (International-Euro)"
 
         __ctrl.Value = "IBM01148"
@@ -584,7 +563,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control125
         __ctrl.Text = "IBM EBCDIC (Italy)"
 
         __ctrl.Value = "IBM280"
@@ -611,7 +589,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control126
         __ctrl.Text = "IBM EBCDIC (Italy-Euro)"
 
         __ctrl.Value = "IBM01144"
@@ -638,7 +615,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control127
         __ctrl.Text = "IBM EBCDIC (Japanese katakana)"
 
         __ctrl.Value = "IBM290"
@@ -665,7 +641,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control128
         __ctrl.Text = "IBM EBCDIC (Korean Extended)"
 
         __ctrl.Value = "x-EBCDIC-KoreanExtended"
@@ -692,7 +667,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control129
         __ctrl.Text = "IBM EBCDIC (Multilingual Latin-2)"
 
         __ctrl.Value = "IBM870"
@@ -719,7 +693,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control130
         __ctrl.Text = "IBM EBCDIC (Spain)"
 
         __ctrl.Value = "IBM284"
@@ -746,7 +719,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control131
         __ctrl.Text = "IBM EBCDIC (Spain-Euro)"
 
         __ctrl.Value = "IBM01145"
@@ -773,7 +745,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control132
         __ctrl.Text = "IBM EBCDIC (Thai)"
 
         __ctrl.Value = "IBM-Thai"
@@ -800,7 +771,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control133
         __ctrl.Text = "IBM EBCDIC (Turkish Latin-5)"
 
         __ctrl.Value = "IBM1026"
@@ -827,7 +797,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control134
         __ctrl.Text = "IBM EBCDIC (Turkish)"
 
         __ctrl.Value = "IBM905"
@@ -854,7 +823,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control135
         __ctrl.Text = "IBM EBCDIC (UK)"
 
         __ctrl.Value = "IBM285"
@@ -881,7 +849,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control136
         __ctrl.Text = "IBM EBCDIC (UK-Euro)"
 
         __ctrl.Value = "IBM01146"
@@ -908,7 +875,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control137
         __ctrl.Text = "IBM EBCDIC (US-Canada)"
 
         __ctrl.Value = "IBM037"
@@ -935,7 +901,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control138
         __ctrl.Text = "IBM EBCDIC (US-Canada-Euro)"
 
         __ctrl.Value = "IBM01140"
@@ -962,7 +927,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control139
         __ctrl.Text = "IBM Latin-1"
 
         __ctrl.Value = "IBM01047"
@@ -989,7 +953,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control140
         __ctrl.Text = "IBM Latin-1"
 
         __ctrl.Value = "IBM00924"
@@ -1016,7 +979,6 @@ Partial Public Class passwords_templates_edit_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
 
-        ' __BuildControl__control141
         __ctrl.Text = "Icelandic (DOS)"
 
         __ctrl.Value = "ibm861"

@@ -10,15 +10,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control550() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 134279, 58, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -66,15 +64,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control551() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    </td>" & vbCrLf & "                                                </tr>" & vbCrLf & "                                                <tr>" & vbCrLf & "                                                    <td class=""alternateRow"">" & vbCrLf & "                                                        <div style=""float: left;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 134343, 331, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -110,15 +106,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control552() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 134740, 70, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -160,15 +154,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control553() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 134956, 58, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -210,15 +202,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control554() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl("   " & vbCrLf & "                                                    </td>" & vbCrLf & "                                                    <td class=""alternateRow"" style=""text-align: center;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 135236, 169, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -254,15 +244,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control555() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                                    <td class=""alternateRow"" style=""text-align: center;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 135479, 112, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -298,15 +286,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control556() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                                     <td class=""alternateRow"" style=""text-align: center;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 135664, 113, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -344,15 +330,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control557() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                                    <td class=""alternateRow"">" & vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 135869, 142, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -609,15 +593,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control566() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 137712, 58, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -628,15 +610,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control567() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                            Select Password Generator options." & vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 137841, 154, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -751,15 +731,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control571() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                        <br />" & vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 138716, 122, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -872,15 +850,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control575() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 139516, 58, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -936,15 +912,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control576() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 139580, 58, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
     '''<summary>
@@ -955,15 +929,13 @@ Partial Public Class passwords_templates_edit_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control577() As Global.System.Web.UI.LiteralControl
-        Dim __ctrl As Global.System.Web.UI.LiteralControl
         Dim lc As Global.System.Web.UI.LiteralControl
 
         lc = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                            Enter your List values below, separated by commas.<br />" & vbCrLf & "                                                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {lc, Nothing, 139707, 180, True})
-        __ctrl = lc
 
-        Return __ctrl
+        Return lc
     End Function
 
 End Class
